@@ -1,0 +1,69 @@
+Public Class AddMensagem
+
+
+    Public aviso As String = "Resposta Adicionada"
+    Public editar As Boolean = False
+    Public id_message As Integer
+    Dim Bdados As BData = New BData("data.json")
+
+    ''' <summary>
+    ''' The result of ShowDialog is not checked, so midia gets whatever FileName holds when the
+    ''' dialog closes, even after Cancel.
+    ''' </summary>
+    Private Sub abrirmidia_Click(sender As Object, e As EventArgs) Handles abrirmidia.Click
+        Dim dlg As New OpenFileDialog
+        dlg.InitialDirectory = "Downloads"
+        dlg.Title = "Selecionar Mídia"
+        dlg.Filter = "Imagens|*.jpeg;*.jpg;*.png;*.gif;|Vídeos|*.mp4|Áudios|*.ogg|Documentos|*.pdf;*.doc;*.xls"
+        dlg.ShowDialog()
+        midia.Text = dlg.FileName
+    End Sub
+
+    Private Sub active_message_CheckedChanged(sender As Object, e As EventArgs) Handles active_message.CheckedChanged
+        ' The message box stays editable only while this box is ticked.
+        Select Case active_message.Checked
+            Case True
+                mensagem.Enabled = True
+            Case False
+                mensagem.Enabled = False
+
+        End Select
+    End Sub
+
+    Private Sub AddMensagem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.TopMost = True
+
+    End Sub
+
+    Private Async Sub abrir_navegador__Click(sender As Object, e As EventArgs) Handles abrir_navegador_.Click
+
+        ' Fields are copied as they stand, so Message takes mensagem's text even when
+        ' active_message is unticked.
+        Dim data = New BDataModel()
+        data.Title = assunto.Text
+        data.Message = mensagem.Text
+        data.Media = midia.Text
+        data.HasAudio = audio.Checked
+        ' When editar is set, id_message is reused and nothing is added.
+        If (editar) Then
+            data.Id = id_message
+
+        Else
+            Dim ms As New Random
+            ' Next(10000) gives 0 to 9999, so two replies can get the same id.
+            data.Id = ms.Next(10000)
+
+            BData.AddNewData(data)
+
+
+        End If
+
+        ' The list is emptied before the reload so entries are not listed twice.
+        FrmFlash.mensagens.Items.Clear()
+        BData.ListDataByCategory("")
+
+        Me.Close()
+
+    End Sub
+
+End Class
