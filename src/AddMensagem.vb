@@ -44,9 +44,11 @@ Public Class AddMensagem
         data.Message = mensagem.Text
         data.Media = midia.Text
         data.HasAudio = audio.Checked
-        ' When editar is set, id_message is reused and nothing is added.
+        ' When editar is set, the record under id_message is replaced by the edited one.
         If (editar) Then
             data.Id = id_message
+            BData.DeleteData(id_message)
+            BData.AddNewData(data)
 
         Else
             Dim ms As New Random
