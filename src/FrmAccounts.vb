@@ -1,0 +1,13 @@
+Public Class FrmAccounts
+    ''' <summary>
+    ''' Gives each account tab its WhatsApp Web session, registered under the tab's TabIndex, the key
+    ''' that FrmFlash looks the account up by.
+    ''' </summary>
+    Private Sub FrmAccounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        For Each tab As TabPage In TabControl1.TabPages
+            Dim intance As New WhatsAppIntance()
+            tab.Controls.Add(intance.Browser)
+            WhatsAppAccounts.WhatsAppIntances(tab.TabIndex) = intance
+        Next
+    End Sub
+End Class

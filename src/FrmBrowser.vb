@@ -1,0 +1,3 @@
+Public Class FrmBrowser
+
+End Class
