@@ -7,16 +7,16 @@ Public Class AddMensagem
     Dim Bdados As BData = New BData("data.json")
 
     ''' <summary>
-    ''' The result of ShowDialog is not checked, so midia gets whatever FileName holds when the
-    ''' dialog closes, even after Cancel.
+    ''' midia takes the chosen file only when the dialog is confirmed, so Cancel keeps the media
+    ''' already chosen.
     ''' </summary>
     Private Sub abrirmidia_Click(sender As Object, e As EventArgs) Handles abrirmidia.Click
-        Dim dlg As New OpenFileDialog
-        dlg.InitialDirectory = "Downloads"
-        dlg.Title = "Selecionar Mídia"
-        dlg.Filter = "Imagens|*.jpeg;*.jpg;*.png;*.gif;|Vídeos|*.mp4|Áudios|*.ogg|Documentos|*.pdf;*.doc;*.xls"
-        dlg.ShowDialog()
-        midia.Text = dlg.FileName
+        Using dlg As New OpenFileDialog
+            dlg.InitialDirectory = "Downloads"
+            dlg.Title = "Selecionar Mídia"
+            dlg.Filter = "Imagens|*.jpeg;*.jpg;*.png;*.gif;|Vídeos|*.mp4|Áudios|*.ogg|Documentos|*.pdf;*.doc;*.xls"
+            If dlg.ShowDialog() = DialogResult.OK Then midia.Text = dlg.FileName
+        End Using
     End Sub
 
     Private Sub active_message_CheckedChanged(sender As Object, e As EventArgs) Handles active_message.CheckedChanged
@@ -37,11 +37,11 @@ Public Class AddMensagem
 
     Private Async Sub abrir_navegador__Click(sender As Object, e As EventArgs) Handles abrir_navegador_.Click
 
-        ' Fields are copied as they stand, so Message takes mensagem's text even when
-        ' active_message is unticked.
+        ' Message takes mensagem's text only when active_message is ticked; otherwise the reply
+        ' has no text.
         Dim data = New BDataModel()
         data.Title = assunto.Text
-        data.Message = mensagem.Text
+        data.Message = If(active_message.Checked, mensagem.Text, "")
         data.Media = midia.Text
         data.HasAudio = audio.Checked
         ' When editar is set, the record under id_message is replaced by the edited one.
@@ -52,8 +52,10 @@ Public Class AddMensagem
 
         Else
             Dim ms As New Random
-            ' Next(10000) gives 0 to 9999, so two replies can get the same id.
-            data.Id = ms.Next(10000)
+            ' Next(10000) gives 0 to 9999; an id already in the store is drawn again.
+            Do
+                data.Id = ms.Next(10000)
+            Loop While BData.HasId(data.Id)
 
             BData.AddNewData(data)
 

@@ -63,6 +63,10 @@ Public Class BData
         Save(all)
     End Sub
 
+    Public Shared Function HasId(id As Integer) As Boolean
+        Return Load().Any(Function(d) d.Id = id)
+    End Function
+
     Public Shared Sub DeleteData(id As Integer)
         Dim all = Load()
         all.RemoveAll(Function(d) d.Id = id)

@@ -24,7 +24,7 @@ Public Class ReplyStoreTests
                 End With
                 Dim text = Ui.Stored()(0), media = Ui.Stored()(1)
                 Assert.Equal({"Boas-vindas", "Olá!", ""}, {text.Title, text.Message, text.Media})
-                Assert.Equal({"Catálogo", "catalogo.ogg"}, {media.Title, media.Media})
+                Assert.Equal({"Catálogo", "", "catalogo.ogg"}, {media.Title, media.Message, media.Media})
                 Assert.True(media.HasAudio)
                 Assert.Equal({"Boas-vindas", "Catálogo"}, Ui.Listed())
             End Sub)
