@@ -30,7 +30,7 @@ Partial Class AddMensagem
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.assunto = New System.Windows.Forms.TextBox()
-        Me.abrir_navegador_ = New System.Windows.Forms.Button()
+        Me.adicionar = New System.Windows.Forms.Button()
         Me.audio = New System.Windows.Forms.CheckBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.abrirmidia = New System.Windows.Forms.Button()
@@ -98,7 +98,7 @@ Partial Class AddMensagem
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel2.Controls.Add(Me.Label3)
         Me.Panel2.Controls.Add(Me.assunto)
-        Me.Panel2.Controls.Add(Me.abrir_navegador_)
+        Me.Panel2.Controls.Add(Me.adicionar)
         Me.Panel2.Controls.Add(Me.audio)
         Me.Panel2.Controls.Add(Me.Label2)
         Me.Panel2.Controls.Add(Me.abrirmidia)
@@ -131,18 +131,18 @@ Partial Class AddMensagem
         Me.assunto.TabIndex = 53
         Me.assunto.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'abrir_navegador_
+        'adicionar
         '
-        Me.abrir_navegador_.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.abrir_navegador_.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.abrir_navegador_.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.abrir_navegador_.ForeColor = System.Drawing.SystemColors.Menu
-        Me.abrir_navegador_.Location = New System.Drawing.Point(4, 444)
-        Me.abrir_navegador_.Name = "abrir_navegador_"
-        Me.abrir_navegador_.Size = New System.Drawing.Size(396, 39)
-        Me.abrir_navegador_.TabIndex = 52
-        Me.abrir_navegador_.Text = "Adicionar Resposta"
-        Me.abrir_navegador_.UseVisualStyleBackColor = False
+        Me.adicionar.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.adicionar.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.adicionar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.adicionar.ForeColor = System.Drawing.SystemColors.Menu
+        Me.adicionar.Location = New System.Drawing.Point(4, 444)
+        Me.adicionar.Name = "adicionar"
+        Me.adicionar.Size = New System.Drawing.Size(396, 39)
+        Me.adicionar.TabIndex = 52
+        Me.adicionar.Text = "Adicionar Resposta"
+        Me.adicionar.UseVisualStyleBackColor = False
         '
         'audio
         '
@@ -250,7 +250,7 @@ Partial Class AddMensagem
     Friend WithEvents active_message As CheckBox
     Friend WithEvents Label1 As Label
     Friend WithEvents mensagem As RichTextBox
-    Friend WithEvents abrir_navegador_ As Button
+    Friend WithEvents adicionar As Button
     Friend WithEvents Label3 As Label
     Friend WithEvents assunto As TextBox
     Friend WithEvents IconButton1 As FontAwesome.Sharp.IconButton

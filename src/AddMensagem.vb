@@ -35,7 +35,7 @@ Public Class AddMensagem
 
     End Sub
 
-    Private Async Sub abrir_navegador__Click(sender As Object, e As EventArgs) Handles abrir_navegador_.Click
+    Private Async Sub adicionar_Click(sender As Object, e As EventArgs) Handles adicionar.Click
 
         ' Message takes mensagem's text only when active_message is ticked; otherwise the reply
         ' has no text.

@@ -12,7 +12,7 @@ Public Class ReplyStoreTests
                     .active_message.Checked = True
                     Assert.True(.mensagem.Enabled)
                     .mensagem.Text = "Olá!"
-                    .abrir_navegador_.PerformClick()
+                    .adicionar.PerformClick()
                 End With
                 panel.IconButton7.PerformClick()
                 panel.extr_grupos.PerformClick()
@@ -20,7 +20,7 @@ Public Class ReplyStoreTests
                     .assunto.Text = "Catálogo"
                     .midia.Text = "catalogo.ogg"
                     .audio.Checked = True
-                    .abrir_navegador_.PerformClick()
+                    .adicionar.PerformClick()
                 End With
                 Dim text = Ui.Stored()(0), media = Ui.Stored()(1)
                 Assert.Equal({"Boas-vindas", "Olá!", ""}, {text.Title, text.Message, text.Media})
@@ -40,7 +40,7 @@ Public Class ReplyStoreTests
                 With My.Forms.AddMensagem
                     Assert.Equal("Olá!", .mensagem.Text)
                     .mensagem.Text = "Olá, tudo bem?"
-                    .abrir_navegador_.PerformClick()
+                    .adicionar.PerformClick()
                 End With
                 Dim edited = Ui.Stored().Single(Function(reply) reply.Id = 7)
                 Assert.Equal({"Oi", "Olá, tudo bem?"}, {edited.Title, edited.Message})
