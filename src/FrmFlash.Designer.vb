@@ -26,7 +26,7 @@ Partial Class FrmFlash
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmFlash))
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel3 = New System.Windows.Forms.Panel()
-        Me.extr_grupos = New FontAwesome.Sharp.IconButton()
+        Me.nova_mensagem = New FontAwesome.Sharp.IconButton()
         Me.IconButton7 = New FontAwesome.Sharp.IconButton()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
@@ -70,36 +70,36 @@ Partial Class FrmFlash
         'Panel3
         '
         Me.Panel3.BackColor = System.Drawing.Color.FromArgb(CType(CType(7, Byte), Integer), CType(CType(65, Byte), Integer), CType(CType(76, Byte), Integer))
-        Me.Panel3.Controls.Add(Me.extr_grupos)
+        Me.Panel3.Controls.Add(Me.nova_mensagem)
         Me.Panel3.Location = New System.Drawing.Point(123, 12)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(202, 53)
         Me.Panel3.TabIndex = 25
         Me.Panel3.Visible = False
         '
-        'extr_grupos
+        'nova_mensagem
         '
-        Me.extr_grupos.BackColor = System.Drawing.Color.Transparent
-        Me.extr_grupos.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.extr_grupos.FlatAppearance.BorderColor = System.Drawing.Color.CadetBlue
-        Me.extr_grupos.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
-        Me.extr_grupos.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
-        Me.extr_grupos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.extr_grupos.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.extr_grupos.ForeColor = System.Drawing.Color.White
-        Me.extr_grupos.IconChar = FontAwesome.Sharp.IconChar.CommentDots
-        Me.extr_grupos.IconColor = System.Drawing.Color.White
-        Me.extr_grupos.IconFont = FontAwesome.Sharp.IconFont.Auto
-        Me.extr_grupos.IconSize = 32
-        Me.extr_grupos.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.extr_grupos.Location = New System.Drawing.Point(6, 4)
-        Me.extr_grupos.Name = "extr_grupos"
-        Me.extr_grupos.Padding = New System.Windows.Forms.Padding(10, 0, 15, 9)
-        Me.extr_grupos.Size = New System.Drawing.Size(174, 40)
-        Me.extr_grupos.TabIndex = 0
-        Me.extr_grupos.Text = "Nova Mensagem"
-        Me.extr_grupos.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.extr_grupos.UseVisualStyleBackColor = False
+        Me.nova_mensagem.BackColor = System.Drawing.Color.Transparent
+        Me.nova_mensagem.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.nova_mensagem.FlatAppearance.BorderColor = System.Drawing.Color.CadetBlue
+        Me.nova_mensagem.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
+        Me.nova_mensagem.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
+        Me.nova_mensagem.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.nova_mensagem.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.nova_mensagem.ForeColor = System.Drawing.Color.White
+        Me.nova_mensagem.IconChar = FontAwesome.Sharp.IconChar.CommentDots
+        Me.nova_mensagem.IconColor = System.Drawing.Color.White
+        Me.nova_mensagem.IconFont = FontAwesome.Sharp.IconFont.Auto
+        Me.nova_mensagem.IconSize = 32
+        Me.nova_mensagem.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.nova_mensagem.Location = New System.Drawing.Point(6, 4)
+        Me.nova_mensagem.Name = "nova_mensagem"
+        Me.nova_mensagem.Padding = New System.Windows.Forms.Padding(10, 0, 15, 9)
+        Me.nova_mensagem.Size = New System.Drawing.Size(174, 40)
+        Me.nova_mensagem.TabIndex = 0
+        Me.nova_mensagem.Text = "Nova Mensagem"
+        Me.nova_mensagem.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.nova_mensagem.UseVisualStyleBackColor = False
         '
         'IconButton7
         '
@@ -430,7 +430,7 @@ Partial Class FrmFlash
     Friend WithEvents ColumnHeader3 As ColumnHeader
     Friend WithEvents Label12 As Label
     Friend WithEvents Label11 As Label
-    Friend WithEvents extr_grupos As FontAwesome.Sharp.IconButton
+    Friend WithEvents nova_mensagem As FontAwesome.Sharp.IconButton
     Friend WithEvents IconButton6 As FontAwesome.Sharp.IconButton
     Friend WithEvents IconButton5 As FontAwesome.Sharp.IconButton
     Friend WithEvents IconButton4 As FontAwesome.Sharp.IconButton

@@ -10,7 +10,7 @@ Public Class FrmFlash
     ''' Toggles Panel3, which holds this same button, and then opens AddMensagem. Unlike the Label4
     ''' path, it does not set editar or id_message.
     ''' </summary>
-    Private Sub extr_grupos_Click(sender As Object, e As EventArgs) Handles extr_grupos.Click
+    Private Sub nova_mensagem_Click(sender As Object, e As EventArgs) Handles nova_mensagem.Click
         Dim visivel As Boolean = True
         ' VB compares a Boolean with 0 numerically, so Case 0 matches False and Case visivel
         ' matches True. Each click therefore flips the panel's visibility.
@@ -176,7 +176,7 @@ Public Class FrmFlash
     End Sub
 
     ''' <summary>
-    ''' Flips Panel3 the same way as extr_grupos_Click, but does not open AddMensagem.
+    ''' Flips Panel3 the same way as nova_mensagem_Click, but does not open AddMensagem.
     ''' </summary>
     Private Sub IconButton7_Click(sender As Object, e As EventArgs) Handles IconButton7.Click
         Dim visivel As Boolean = True

@@ -6,7 +6,7 @@ Public Class ReplyStoreTests
                 Dim panel = My.Forms.FrmFlash
                 panel.Show()
                 panel.IconButton7.PerformClick()
-                panel.extr_grupos.PerformClick()
+                panel.nova_mensagem.PerformClick()
                 With My.Forms.AddMensagem
                     .assunto.Text = "Boas-vindas"
                     .active_message.Checked = True
@@ -15,7 +15,7 @@ Public Class ReplyStoreTests
                     .adicionar.PerformClick()
                 End With
                 panel.IconButton7.PerformClick()
-                panel.extr_grupos.PerformClick()
+                panel.nova_mensagem.PerformClick()
                 With My.Forms.AddMensagem
                     .assunto.Text = "Catálogo"
                     .midia.Text = "catalogo.ogg"
