@@ -11,13 +11,10 @@ Public Class FrmFlash
     ''' path, it does not set editar or id_message.
     ''' </summary>
     Private Sub nova_mensagem_Click(sender As Object, e As EventArgs) Handles nova_mensagem.Click
-        Dim visivel As Boolean = True
-        ' VB compares a Boolean with 0 numerically, so Case 0 matches False and Case visivel
-        ' matches True. Each click therefore flips the panel's visibility.
         Select Case Panel3.Visible
-            Case 0
+            Case False
                 Panel3.Visible = True
-            Case visivel
+            Case True
                 Panel3.Visible = False
         End Select
 
@@ -179,11 +176,10 @@ Public Class FrmFlash
     ''' Flips Panel3 the same way as nova_mensagem_Click, but does not open AddMensagem.
     ''' </summary>
     Private Sub IconButton7_Click(sender As Object, e As EventArgs) Handles IconButton7.Click
-        Dim visivel As Boolean = True
         Select Case Panel3.Visible
-            Case 0
+            Case False
                 Panel3.Visible = True
-            Case visivel
+            Case True
                 Panel3.Visible = False
         End Select
     End Sub
