@@ -38,7 +38,7 @@ Public Class FrmFlash
 
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles parar.Tick
+    Private Sub parar_Tick(sender As Object, e As EventArgs) Handles parar.Tick
 
     End Sub
     Dim navegador As Boolean = False
@@ -221,7 +221,7 @@ Public Class FrmFlash
         BData.ClearData()
     End Sub
 
-    Private Async Sub inicio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Async Sub FrmFlash_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Takes the icon associated with the running executable and replaces the one the designer
         ' loaded.
         Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(Assembly.GetExecutingAssembly().Location)
