@@ -51,10 +51,10 @@ Public Class AddMensagem
             BData.AddNewData(data)
 
         Else
-            Dim ms As New Random
+            Dim random As New Random
             ' Next(10000) gives 0 to 9999; an id already in the store is drawn again.
             Do
-                data.Id = ms.Next(10000)
+                data.Id = random.Next(10000)
             Loop While BData.HasId(data.Id)
 
             BData.AddNewData(data)

@@ -85,14 +85,14 @@ Public Class FrmFlash
             ' it to update that record.
             AddMensagem.id_message = mensagem.Tag
             AddMensagem.editar = True
-            AddMensagem.assunto.Text() = mensagem.Text
-            AddMensagem.mensagem.Text() = mensagem.SubItems(1).Text
+            AddMensagem.assunto.Text = mensagem.Text
+            AddMensagem.mensagem.Text = mensagem.SubItems(1).Text
             ' active_message is only ever checked here, never cleared, so a row with an empty
             ' message leaves the checkbox as it already was.
             If mensagem.SubItems(1).Text <> "" Then
                 AddMensagem.active_message.Checked = True
             End If
-            AddMensagem.midia.Text() = mensagem.SubItems(2).Text
+            AddMensagem.midia.Text = mensagem.SubItems(2).Text
             Exit For
         Next
     End Sub
