@@ -5,9 +5,9 @@ Public Class FrmAccounts
     ''' </summary>
     Private Sub FrmAccounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         For Each tab As TabPage In TabControl1.TabPages
-            Dim intance As New WhatsAppIntance()
-            tab.Controls.Add(intance.Browser)
-            WhatsAppAccounts.WhatsAppIntances(tab.TabIndex) = intance
+            Dim session As New WhatsAppIntance()
+            tab.Controls.Add(session.Browser)
+            WhatsAppAccounts.WhatsAppIntances(tab.TabIndex) = session
         Next
     End Sub
 End Class
